@@ -158,7 +158,7 @@ Public Class Form1
         Dim hpath As String
         Dim isTvOrRadioFilePath As String
         Dim fullPath As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase
-        hpath = fullPath.Substring(0, fullPath.LastIndexOf("\"))
+        hpath = Path.GetDirectoryName(New Uri(fullPath).LocalPath)
         If enistv = "0" Then
             isTvOrRadioFilePath = (hpath & "\music.txt").Replace("\", "/")
         ElseIf enistv = "1" Then
@@ -372,7 +372,7 @@ Public Class Form1
 
         Dim hpath As String
         Dim fullPath As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase
-        hpath = fullPath.Substring(0, fullPath.LastIndexOf("\"))
+        hpath = Path.GetDirectoryName(New Uri(fullPath).LocalPath)
         Dim sw As New StreamWriter(hpath & "\music.txt")
 
         sw.Write(elstr)
@@ -667,7 +667,7 @@ Public Class Form1
 
         Dim hpath As String
         Dim fullPath As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase
-        hpath = fullPath.Substring(0, fullPath.LastIndexOf("\"))
+        hpath = Path.GetDirectoryName(New Uri(fullPath).LocalPath)
         Dim sw As New StreamWriter(hpath & "\music.txt")
 
         sw.Write(elstr)
@@ -890,7 +890,7 @@ Public Class Form1
         enwhichnow = "1"
         savestate()
         If ennowmp3 <> "none" Then
-            System.Diagnostics.Process.Start(ennowmp3.Replace("\", "/"))
+            System.Diagnostics.Process.Start("xdg-open", """" & ennowmp3.Replace("\", "/") & """")
 
 
         End If
@@ -935,7 +935,7 @@ Public Class Form1
 
         Dim hpath As String
         Dim fullPath As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase
-        hpath = fullPath.Substring(0, fullPath.LastIndexOf("\"))
+        hpath = Path.GetDirectoryName(New Uri(fullPath).LocalPath)
         If RadioButton1.Checked Then
             Dim sw As New StreamWriter(hpath & "\music.txt")
 
@@ -1101,7 +1101,7 @@ Public Class Form1
 
                 Dim hpath As String
                 Dim fullPath As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase
-                hpath = fullPath.Substring(0, fullPath.LastIndexOf("\"))
+                hpath = Path.GetDirectoryName(New Uri(fullPath).LocalPath)
                 Dim sde As String
 
                 sde = (hpath & "\music.txt").Replace("\", "/")
@@ -1138,7 +1138,7 @@ Public Class Form1
 
                 Dim hpath As String
                 Dim fullPath As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase
-                hpath = fullPath.Substring(0, fullPath.LastIndexOf("\"))
+                hpath = Path.GetDirectoryName(New Uri(fullPath).LocalPath)
                 Dim sde As String
 
                 sde = (hpath & "\tv.txt").Replace("\", "/")
