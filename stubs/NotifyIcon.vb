@@ -4,6 +4,11 @@ Namespace OpenNETCF.Windows.Forms
         Inherits System.ComponentModel.Component
         Private ReadOnly tray As New System.Windows.Forms.NotifyIcon
 
+        Public Sub New()
+            'the icon leaves the tray when the program ends, while the display is still there
+            AddHandler System.Windows.Forms.Application.ApplicationExit, Sub(sender, e) tray.Dispose()
+        End Sub
+
         Public Custom Event Click As EventHandler
             AddHandler(ByVal value As EventHandler)
                 AddHandler tray.Click, value
