@@ -52,10 +52,11 @@ Public Class HomeTests
         Run(Nothing, Sub(form)
                          ChosenFile = song
                          Click(form.PictureBox10)
-                         Assert.Equal(song, form.ennowmp3)
+                         Assert.True(Wait(Function() form.ennowmp3 = song))
                          Assert.Equal(song, Field(2))
                          ChosenFile = Nothing
                          Click(form.PictureBox10)
+                         Assert.True(Wait(Function() Messages.Count = 2))
                          Assert.Equal(song, form.ennowmp3)
                      End Sub)
     End Sub
@@ -71,10 +72,9 @@ Public Class HomeTests
         Environment.SetEnvironmentVariable("PATH", opener & ":" & Environment.GetEnvironmentVariable("PATH"))
         Run("0,0,/music/my song.mp3,1,1,0,none", Sub(form)
                                                      Click(form.PictureBox8)
-                                                     Pump(500)
                                                      Assert.Equal("1", Field(0))
+                                                     Assert.True(Wait(Function() File.Exists(opened) AndAlso File.ReadAllText(opened) = "/music/my song.mp3" & vbLf))
                                                  End Sub)
-        Assert.Equal("/music/my song.mp3", File.ReadAllText(opened).Trim())
     End Sub
 
     <Fact()> _

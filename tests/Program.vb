@@ -86,7 +86,7 @@ Module Program
         Return found
     End Function
 
-    'Answers a message box with Reply, and a file dialog with ChosenFile (Nothing: Cancel).
+    'Answers a message box with Reply, and a file dialog with ChosenFile (Nothing: Cancel); notes each in Messages.
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each open As Form In Application.OpenForms
             If TypeOf open Is Form1 Then Continue For
@@ -99,6 +99,7 @@ Module Program
             Dim controls As List(Of Control) = All(open)
             Dim boxes As List(Of Control) = controls.FindAll(Function(c) TypeOf c Is ComboBox)
             If boxes.Count < 2 Then Continue For
+            Messages.Add(open.Text)
             If ChosenFile Is Nothing Then
                 open.DialogResult = DialogResult.Cancel
             Else
