@@ -9,7 +9,8 @@ Public Class Form1
     Public Shared Function SendMessage(ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As IntPtr
     End Function
     Public Const WM_CLOSE = &H10
-    Public Const WM_ENTER = 13
+    Public Const WM_KEYDOWN = &H100
+    Public Const VK_RETURN = 13
     Public musicpath As String
     Const SW_HIDE = 0
     Const SW_SHOWNORMAL = 1
@@ -258,7 +259,7 @@ Public Class Form1
         handle1 = FindWindow(Nothing, "下載檔案")
         If handle1.ToInt32 > 0 Then
             Dim result As IntPtr
-            result = SendMessage(handle1, WM_ENTER, 0, 0)
+            result = SendMessage(handle1, WM_KEYDOWN, VK_RETURN, 0)
         End If
 
         handle2 = FindWindow(Nothing, "Windows Media")
@@ -429,7 +430,7 @@ Public Class Form1
 
         On Error Resume Next
         If args.NewValue.ToString.Contains(".mp3") Or args.NewValue.ToString.Contains(".wma") Then
-            showword = Replace(args.NewValue.ToString, ".mp3", "")
+            showword = Replace(Replace(args.NewValue.ToString, ".mp3", ""), ".wma", "")
         Else
             showword = ComboBox1.Text
         End If
@@ -517,8 +518,7 @@ Public Class Form1
     Public Sub savestate()
         On Error Resume Next
         Dim reg As Microsoft.Win32.RegistryKey
-        reg = Registry.CurrentUser.OpenSubKey("Software", True)
-        reg = reg.CreateSubKey("fentatia")
+        reg = Registry.CurrentUser.CreateSubKey("Software\fentatia")
 
         reg.SetValue("now", enwhichnow & "," & enradioindex & "," & ennowmp3 & "," & enisa2dpauto & "," & _
                               enisa2dpshow & "," & enistv & "," & entvindex, RegistryValueKind.String)
@@ -764,7 +764,7 @@ Public Class Form1
     End Sub
     Private Sub upword(ByVal sayword As String)
 
-        Dim sendweb As New Uri("http://radioservice.example/order/radio/enewsm2.asp?ord=updateword&myword=" & sayword & "&info=" & deviceid.GetDeviceID())
+        Dim sendweb As New Uri("http://radioservice.example/order/radio/enewsm2.asp?ord=updateword&myword=" & Uri.EscapeDataString(sayword) & "&info=" & deviceid.GetDeviceID())
         WebBrowser1.Navigate(sendweb)
     End Sub
 
@@ -779,6 +779,8 @@ Public Class Form1
         '将HTTP相应返回的目标数据读入StreamReader
         Dim sr2 As New StreamReader(objHttpResponse2.GetResponseStream, System.Text.Encoding.GetEncoding(950))
         objhtml = sr2.ReadToEnd
+        objHttpResponse2.Close()
+        sr2.Close()
         Return objhtml
 
     End Function
