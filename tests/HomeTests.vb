@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Microsoft.Win32
 
-'J3-J10: the home tab.
+'The home tab.
 Public Class HomeTests
     Private Shared Function Field(ByVal index As Integer) As String
         Return Saved().Split(","c)(index)

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 
-'J11-J14: the headset's states, the registration and the SMS inquiry.
+'The headset's states, the registration and the SMS inquiry.
 Public Class PhoneTests
     Private Shared Sub State(ByVal name As String, ByVal value As String)
         Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "state")

@@ -1,4 +1,4 @@
-'J1, J2, J15: the start, the tray icon and quitting.
+'The start, the tray icon and quitting.
 Public Class StartTests
     <Fact()> _
     Sub StartFillsStationsRestoresStateAndHidesToTray()
