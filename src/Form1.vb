@@ -258,8 +258,7 @@ Public Class Form1
         Dim handle1, handle2 As IntPtr
         handle1 = FindWindow(Nothing, "下載檔案")
         If handle1.ToInt32 > 0 Then
-            Dim result As IntPtr
-            result = SendMessage(handle1, WM_KEYDOWN, VK_RETURN, 0)
+            SendMessage(handle1, WM_KEYDOWN, VK_RETURN, 0)
         End If
 
         handle2 = FindWindow(Nothing, "Windows Media")
