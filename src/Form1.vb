@@ -106,7 +106,7 @@ Public Class Form1
     Public enisa2dpshow As String = "1"
 
     Public enistv As String = "0"
-    Public fist As Boolean = True
+    Public first As Boolean = True
     Private WithEvents NTF As New Microsoft.WindowsCE.Forms.Notification
     Private WithEvents notif As New OpenNETCF.Windows.Forms.NotifyIcon
 
@@ -251,8 +251,8 @@ Public Class Form1
     Public showword As String
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
-        If fist Then
-            fist = False
+        If first Then
+            first = False
             Me.Hide()
         End If
         Dim handle1, handle2 As IntPtr
@@ -551,7 +551,7 @@ Public Class Form1
     End Sub
 
     Private Sub CheckBox1_CheckStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox1.CheckStateChanged
-        If Not fist Then
+        If Not first Then
 
 
             If CheckBox1.Checked Then
@@ -578,7 +578,7 @@ Public Class Form1
     End Sub
 
     Private Sub CheckBox2_CheckStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox2.CheckStateChanged
-        If Not fist Then
+        If Not first Then
 
 
             If CheckBox2.Checked Then
@@ -1097,7 +1097,7 @@ Public Class Form1
         On Error Resume Next
 
         If RadioButton1.Checked Then
-            If Not fist Then
+            If Not first Then
                 Dim tes() As String
 
                 Dim hpath As String
@@ -1134,7 +1134,7 @@ Public Class Form1
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         On Error Resume Next
         If RadioButton2.Checked Then
-            If Not fist Then
+            If Not first Then
                 Dim tes() As String
 
                 Dim hpath As String
