@@ -103,7 +103,7 @@ Public Class Form1
     Public enradioindex As String = "none"
     Public entvindex As String = "none"
     Public enisa2dpauto As String = "1"
-    Public enisa2dpshow As String = "1"
+    Public enisa2dpshuffle As String = "1"
 
     Public enistv As String = "0"
     Public first As Boolean = True
@@ -141,8 +141,8 @@ Public Class Form1
 
         End If
 
-        enisa2dpshow = ss(4)
-        If enisa2dpshow = "1" Then
+        enisa2dpshuffle = ss(4)
+        If enisa2dpshuffle = "1" Then
             CheckBox1.Checked = True
         Else
             CheckBox1.Checked = False
@@ -520,7 +520,7 @@ Public Class Form1
         reg = Registry.CurrentUser.CreateSubKey("Software\fentatia")
 
         reg.SetValue("now", enwhichnow & "," & enradioindex & "," & ennowmp3 & "," & enisa2dpauto & "," & _
-                              enisa2dpshow & "," & enistv & "," & entvindex, RegistryValueKind.String)
+                              enisa2dpshuffle & "," & enistv & "," & entvindex, RegistryValueKind.String)
 
         reg.Close()
     End Sub
@@ -559,7 +559,7 @@ Public Class Form1
                 key.SetValue("shuffle", 1, RegistryValueKind.DWord)
 
                 key.Close()
-                enisa2dpshow = "1"
+                enisa2dpshuffle = "1"
 
                 savestate()
             Else
@@ -567,7 +567,7 @@ Public Class Form1
                 key.SetValue("shuffle", 0, RegistryValueKind.DWord)
                 key.Close()
 
-                enisa2dpshow = "0"
+                enisa2dpshuffle = "0"
 
                 savestate()
             End If
