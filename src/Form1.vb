@@ -1075,8 +1075,8 @@ Public Class Form1
     Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
 
         On Error Resume Next
-        wwa = AxWindowsMediaPlayer1.Ctlcontrols
-        wwa.stop()
+        playercontrols = AxWindowsMediaPlayer1.Ctlcontrols
+        playercontrols.stop()
         Dim handle3 As IntPtr
         handle3 = FindWindow(Nothing, "Windows Media")
         If handle3.ToInt32 > 0 Then
@@ -1089,8 +1089,8 @@ Public Class Form1
 
 
     End Sub
-    Private wwa As WMPLib.IWMPControls
-    Private wws As WMPLib.IWMPNetwork
+    Private playercontrols As WMPLib.IWMPControls
+    Private playernetwork As WMPLib.IWMPNetwork
     Public radiolist() As String
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 
